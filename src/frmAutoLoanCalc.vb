@@ -10,9 +10,6 @@ Partial Public Class frmAutoLoanCalc
         'Add any initialization after the InitializeComponent() call
     End Sub
 
-    ''' <summary>
-    ''' The payment check also compares against 25000 directly, so change both together.
-    ''' </summary>
     Const MaximumLoanAllowed As Integer = 25000
 
     Private Sub frmAutoLoanCalc_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -79,8 +76,8 @@ Partial Public Class frmAutoLoanCalc
         '(100%, and 12 months)
         dblMonthlyRate = (CDbl(nudRate.Value) / 100) / 12
 
-        'Proceed as long as months has some value and loan is at most 25000
-        If gdblMonths >= 0 And dblLoanAmount <= 25000 Then
+        'Proceed as long as months has some value and loan is at most MaximumLoanAllowed
+        If gdblMonths >= 0 And dblLoanAmount <= MaximumLoanAllowed Then
 
             'Compute payment
             dblPayment = Pmt(dblMonthlyRate, gdblMonths, -dblLoanAmount, 0, DueDate.EndOfPeriod)
