@@ -24,7 +24,7 @@ Partial Public Class frmAutoLoanCalc
         'Reset form to initial state
         nudLoanAmount.Value = 0
         ' Five is the rate box minimum; a lower value would throw.
-        nudRate.Value = CDec(5)
+        nudRate.Value = 5
         radFiveYears.Checked = True
         txtMonthlyPayment.Text = "$0.00"
 
