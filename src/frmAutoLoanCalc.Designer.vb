@@ -4,7 +4,7 @@ Partial Public Class frmAutoLoanCalc
     Friend WithEvents lblLoanAmount As System.Windows.Forms.Label
     Friend WithEvents nudLoanAmount As System.Windows.Forms.NumericUpDown
     Friend WithEvents nudRate As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lblMonthlyPayment As System.Windows.Forms.Label
     Friend WithEvents btnComputePayment As System.Windows.Forms.Button
     Friend WithEvents btnReset As System.Windows.Forms.Button
     Friend WithEvents grpYearsLoan As System.Windows.Forms.GroupBox
@@ -34,7 +34,7 @@ Partial Public Class frmAutoLoanCalc
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(frmAutoLoanCalc))
         Me.lblLoanAmount = New System.Windows.Forms.Label()
         Me.lblInterest = New System.Windows.Forms.Label()
-        Me.Label3 = New System.Windows.Forms.Label()
+        Me.lblMonthlyPayment = New System.Windows.Forms.Label()
         Me.txtMonthlyPayment = New System.Windows.Forms.TextBox()
         Me.nudLoanAmount = New System.Windows.Forms.NumericUpDown()
         Me.nudRate = New System.Windows.Forms.NumericUpDown()
@@ -66,13 +66,13 @@ Partial Public Class frmAutoLoanCalc
         Me.lblInterest.Text = "Current Interset Rate (%):"
         Me.lblInterest.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'Label3
+        'lblMonthlyPayment
         '
-        Me.Label3.Location = New System.Drawing.Point(40, 96)
-        Me.Label3.Name = "Label3"
-        Me.Label3.TabIndex = 2
-        Me.Label3.Text = "Monthly payment:"
-        Me.Label3.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblMonthlyPayment.Location = New System.Drawing.Point(40, 96)
+        Me.lblMonthlyPayment.Name = "lblMonthlyPayment"
+        Me.lblMonthlyPayment.TabIndex = 2
+        Me.lblMonthlyPayment.Text = "Monthly payment:"
+        Me.lblMonthlyPayment.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         'txtMonthlyPayment
         '
@@ -175,7 +175,7 @@ Partial Public Class frmAutoLoanCalc
         Me.Controls.Add(Me.nudRate)
         Me.Controls.Add(Me.nudLoanAmount)
         Me.Controls.Add(Me.txtMonthlyPayment)
-        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.lblMonthlyPayment)
         Me.Controls.Add(Me.lblInterest)
         Me.Controls.Add(Me.lblLoanAmount)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
